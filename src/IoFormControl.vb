@@ -173,4 +173,37 @@ Partial Friend Class IoFormControl
 	Friend WithEvents _S_OutputNo_28 As System.Windows.Forms.Label
 
 #End Region
+
+	Private Sub IoFormControl_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
+		Shape1.BackColor = System.Drawing.Color.Gray
+		Shape2.BackColor = System.Drawing.Color.Lime
+		Shape5.BackColor = System.Drawing.Color.Red
+		Shape6.BackColor = System.Drawing.Color.Red
+		Shape4.BackColor = System.Drawing.Color.Yellow
+		TotalCards = Enc7480_Init()
+		If TotalCards = 0 Then
+			Timer1.Enabled = False
+			MsgBox("初始化失败：没有找到控制卡！", MsgBoxStyle.Critical)
+			Exit Sub
+		End If
+		UseCard = 0
+		IO_NUM = 32
+	End Sub
+
+	Private Sub Timer1_Tick(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Timer1.Tick
+		Dim i As Short
+		For i = 0 To IO_NUM - 1
+			S_InputNo(i).BackColor = IIf(Enc7480_Read_InBit(UseCard, i) = 0, Shape1.BackColor, Shape2.BackColor)
+			S_OutputNo(i).BackColor = IIf(Enc7480_Read_OutBit(UseCard, i) = 0, Shape1.BackColor, Shape2.BackColor)
+		Next i
+	End Sub
+
+	Private Sub CB_OutNo_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles CB_OutNo.Click
+		Dim Index As Short = CB_OutNo.GetIndex(eventSender)
+		Enc7480_Write_OutBit(Index, IIf(Enc7480_Read_OutBit(UseCard, Index) = 0, 1, 0))
+	End Sub
+
+	Private Sub IoFormControl_FormClosed(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+		If TotalCards > 0 Then Enc7480_Close()
+	End Sub
 End Class
