@@ -29,7 +29,6 @@ int16_t Enc7480_Init(void)
 void Enc7480_Close(void)
 {
     cards = 0;
-    memset(outputs, 0, sizeof outputs);
 }
 
 static int in_range(int card, int bitno)
