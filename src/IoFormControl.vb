@@ -183,6 +183,7 @@ Partial Friend Class IoFormControl
 		TotalCards = Enc7480_Init()
 		If TotalCards = 0 Then
 			Timer1.Enabled = False
+			FrameOutPut.Enabled = False
 			MsgBox("初始化失败：没有找到控制卡！", MsgBoxStyle.Critical)
 			Exit Sub
 		End If

@@ -58,6 +58,7 @@ Public Class IoFormControlTests
             Assert.IsNotType(Of IoFormControl)(message)
             Assert.Equal(0S, TotalCards)
             Assert.False(form.Timer1.Enabled)
+            Assert.False(form.CB_OutNo(5).Enabled)
             Assert.Equal(Color.Red, form.S_InputNo(0).BackColor)
             form.Close()
         End Using
